@@ -1,0 +1,2 @@
+Partial Class cSupportDataSet
+End Class
