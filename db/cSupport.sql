@@ -1,0 +1,46 @@
+-- cSupport database: the tables that the asset programs read and write.
+CREATE TABLE dbo.ASSET (
+    ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    GUID uniqueidentifier NULL,
+    ID_TYPE int NOT NULL,
+    ID_INVENTORY_ASSET int NULL,
+    MFG nvarchar(50) NULL,
+    MODEL nvarchar(50) NULL,
+    LOCATION nvarchar(50) NULL,
+    TAG_NUMBER nvarchar(50) NOT NULL,
+    SERIAL_NUMBER nvarchar(50) NULL,
+    DT_PURCHASE datetime NULL,
+    DT_WAR_END datetime NULL,
+    DT_MAINT_END datetime NULL,
+    COMMENTS ntext NULL,
+    NAME nvarchar(50) NULL,
+    PENDING_DELETION bit NOT NULL,
+    SYNC_KEY nvarchar(100) NULL,
+    ID_ASSET_RDB_INTEGRATION_DEFINITION int NULL,
+    SOURCE int NULL
+);
+
+CREATE TABLE dbo.ASSET_CUSTOM_FIELDS (
+    ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    ID_FIELD int NOT NULL,
+    ID_ASSET int NOT NULL REFERENCES ASSET (ID),
+    DATA nvarchar(4000) NOT NULL
+);
+
+CREATE TABLE dbo.ASSET_GROUPS (
+    ID_MEMBER int NOT NULL REFERENCES ASSET (ID),
+    ID_GROUP int NOT NULL,
+    PRIMARY KEY (ID_MEMBER, ID_GROUP)
+);
+
+CREATE TABLE dbo.PEOPLE (
+    ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    FIRST_NAME nvarchar(50) NULL,
+    LAST_NAME nvarchar(50) NULL
+);
+
+CREATE TABLE dbo.ASSET_OWNERS (
+    ID_ASSET int NOT NULL REFERENCES ASSET (ID),
+    ID_ASSET_OWNERS int NOT NULL REFERENCES PEOPLE (ID),
+    PRIMARY KEY (ID_ASSET, ID_ASSET_OWNERS)
+);
