@@ -345,6 +345,15 @@ Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Under Mono, ContainerControl.Validate does not commit the row being edited in the grid, which
+    ''' every caller here expects before it reads HasChanges; ending the binding source's edit does.
+    ''' </summary>
+    Private Shadows Function Validate() As Boolean
+        ASSETBindingSource.EndEdit()
+        Return MyBase.Validate()
+    End Function
+
     Private Sub txtSearch_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyUp
         If e.KeyCode = Keys.Enter Then DoSearch(txtSearch.Text)
     End Sub

@@ -395,7 +395,7 @@ Public Class TdsServer
                         Select Case type
                             Case &H26 : value = If(length = 8, BitConverter.ToInt64(bytes, 0), If(length = 4, BitConverter.ToInt32(bytes, 0), If(length = 2, CLng(BitConverter.ToInt16(bytes, 0)), CLng(bytes(0)))))
                             Case &H68 : value = CInt(bytes(0))
-                            Case &H6F : value = New SqlDateTime(BitConverter.ToInt32(bytes, 0), BitConverter.ToInt32(bytes, 4)).Value.ToString("yyyy-MM-dd HH:mm:ss.fff")
+                            Case &H6F : value = New SqlDateTime(BitConverter.ToInt32(bytes, 0), BitConverter.ToInt32(bytes, 4)).Value.ToString("yyyy-MM-dd HH:mm:ss.fff", Globalization.CultureInfo.InvariantCulture)
                             Case &H24 : value = New Guid(bytes).ToString()
                             Case &H6D : value = If(length = 8, BitConverter.ToDouble(bytes, 0), CDbl(BitConverter.ToSingle(bytes, 0)))
                         End Select

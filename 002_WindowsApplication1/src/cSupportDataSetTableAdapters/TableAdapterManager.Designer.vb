@@ -93,13 +93,28 @@ Namespace cSupportDataSetTableAdapters
         End Property
         
         '''<summary>
+        '''Remove inserted rows that become updated rows after calling TableAdapter.Update(inserted rows) first
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function GetRealUpdatedRows(ByVal updatedRows() As Global.System.Data.DataRow, ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Global.System.Data.DataRow()
+            Dim realUpdatedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            For Each row As Global.System.Data.DataRow In updatedRows
+                If (allAddedRows.Contains(row) = false) Then
+                    realUpdatedRows.Add(row)
+                End If
+            Next
+            Return realUpdatedRows.ToArray
+        End Function
+        
+        '''<summary>
         '''Update rows in top-down order.
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Function UpdateUpdatedRows(ByVal dataSet As cSupportDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateUpdatedRows(ByVal dataSet As cSupportDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._aSSETTableAdapter) Is Nothing) Then
                 Dim rows() As Global.System.Data.DataRow = dataSet.ASSET.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                rows = Me.GetRealUpdatedRows(rows, allAddedRows)
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSETTableAdapter.Update(rows))
@@ -108,6 +123,7 @@ Namespace cSupportDataSetTableAdapters
             End If
             If (Not (Me._aSSET_CUSTOM_FIELDSTableAdapter) Is Nothing) Then
                 Dim rows() As Global.System.Data.DataRow = dataSet.ASSET_CUSTOM_FIELDS.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                rows = Me.GetRealUpdatedRows(rows, allAddedRows)
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSET_CUSTOM_FIELDSTableAdapter.Update(rows))
@@ -116,6 +132,7 @@ Namespace cSupportDataSetTableAdapters
             End If
             If (Not (Me._aSSET_GROUPSTableAdapter) Is Nothing) Then
                 Dim rows() As Global.System.Data.DataRow = dataSet.ASSET_GROUPS.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                rows = Me.GetRealUpdatedRows(rows, allAddedRows)
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSET_GROUPSTableAdapter.Update(rows))
@@ -124,6 +141,7 @@ Namespace cSupportDataSetTableAdapters
             End If
             If (Not (Me._aSSET_OWNERSTableAdapter) Is Nothing) Then
                 Dim rows() As Global.System.Data.DataRow = dataSet.ASSET_OWNERS.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                rows = Me.GetRealUpdatedRows(rows, allAddedRows)
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSET_OWNERSTableAdapter.Update(rows))
@@ -137,14 +155,14 @@ Namespace cSupportDataSetTableAdapters
         '''Insert rows in top-down order.
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Function UpdateInsertedRows(ByVal dataSet As cSupportDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateInsertedRows(ByVal dataSet As cSupportDataSet, ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._aSSETTableAdapter) Is Nothing) Then
                 Dim rows() As Global.System.Data.DataRow = dataSet.ASSET.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSETTableAdapter.Update(rows))
-                    allChangedRows.AddRange(rows)
+                    allAddedRows.AddRange(rows)
                 End If
             End If
             If (Not (Me._aSSET_CUSTOM_FIELDSTableAdapter) Is Nothing) Then
@@ -152,7 +170,7 @@ Namespace cSupportDataSetTableAdapters
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSET_CUSTOM_FIELDSTableAdapter.Update(rows))
-                    allChangedRows.AddRange(rows)
+                    allAddedRows.AddRange(rows)
                 End If
             End If
             If (Not (Me._aSSET_GROUPSTableAdapter) Is Nothing) Then
@@ -160,7 +178,7 @@ Namespace cSupportDataSetTableAdapters
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSET_GROUPSTableAdapter.Update(rows))
-                    allChangedRows.AddRange(rows)
+                    allAddedRows.AddRange(rows)
                 End If
             End If
             If (Not (Me._aSSET_OWNERSTableAdapter) Is Nothing) Then
@@ -168,7 +186,7 @@ Namespace cSupportDataSetTableAdapters
                 If ((Not (rows) Is Nothing)  _
                             AndAlso (0 < rows.Length)) Then
                     result = (result + Me._aSSET_OWNERSTableAdapter.Update(rows))
-                    allChangedRows.AddRange(rows)
+                    allAddedRows.AddRange(rows)
                 End If
             End If
             Return result
@@ -258,6 +276,7 @@ Namespace cSupportDataSetTableAdapters
             End If
             Dim workTransaction As Global.System.Data.SqlClient.SqlTransaction = workConnection.BeginTransaction
             Dim allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
             Dim revertConnections As Global.System.Collections.Generic.Dictionary(Of Object, Global.System.Data.SqlClient.SqlConnection) = New Global.System.Collections.Generic.Dictionary(Of Object, Global.System.Data.SqlClient.SqlConnection)()
             Dim result As Integer = 0
             Dim backupDataSet As Global.System.Data.DataSet = Nothing
@@ -296,17 +315,20 @@ Namespace cSupportDataSetTableAdapters
                 '---- Perform updates -----------
                 '
                 If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
-                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
+                    result = (result + Me.UpdateInsertedRows(dataSet, allAddedRows))
                 Else
-                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows))
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateInsertedRows(dataSet, allAddedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
                 End If
                 result = (result + Me.UpdateDeletedRows(dataSet, allChangedRows))
                 '
                 '---- Commit updates -----------
                 '
                 workTransaction.Commit
+                For Each row As Global.System.Data.DataRow In allAddedRows
+                    row.AcceptChanges
+                Next
                 For Each row As Global.System.Data.DataRow In allChangedRows
                     row.AcceptChanges
                 Next
@@ -316,6 +338,12 @@ Namespace cSupportDataSetTableAdapters
                 If Me.BackupDataSetBeforeUpdate Then
                     dataSet.Clear
                     dataSet.Merge(backupDataSet)
+                Else
+                    ' The inserts were rolled back: keep those rows pending so that a retry inserts them.
+                    For Each row As Global.System.Data.DataRow In allAddedRows
+                        row.AcceptChanges
+                        row.SetAdded
+                    Next
                 End If
                 Throw ex
             Finally
