@@ -215,4 +215,17 @@ Public Class FrmMainTests
         Assert.Equal("Filter: ", form.lblFilter.Text)
         Assert.Equal("ProDesk", form.CSupportDataSet.ASSET.FindByID(2).MODEL)
     End Sub
+
+    <Fact>
+    Public Sub OpenAssetWithoutAUrlHandlerReportsTheError()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", IO.Path.GetTempPath())
+        Try
+            form.ASSETDataGridView.CurrentCell = GridRow(2).Cells("AssetID")
+            Dim texts As List(Of String) = Answer(Sub() form.mnuOpenAsset.PerformClick(), DialogResult.OK)
+            Assert.StartsWith("Error opening iexplore.exe. ", Assert.Single(texts))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
 End Class
