@@ -7,10 +7,10 @@ Public Class frmAdvFilter
     End Sub
 
     Private Sub LoadGridView()
-        Dim row As String()
+        Dim row As Object()
         For Each currentField As Field In frmMain.FieldsCollection
             ' Values must follow the designer's column order: use, operator, field, NOT, value.
-            row = New String() {CStr(currentField.UseAdvFilter), currentField.AdvFilterOperator, currentField.DisplayName, CStr(currentField.AdvFilterInvert), currentField.AdvFilterValue}
+            row = New Object() {currentField.UseAdvFilter, currentField.AdvFilterOperator, currentField.DisplayName, currentField.AdvFilterInvert, currentField.AdvFilterValue}
             dgvAdvFilter.Rows.Add(row)
         Next
     End Sub

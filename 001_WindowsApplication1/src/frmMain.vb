@@ -28,6 +28,9 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Under Mono the tool strip lays an empty text box out at its text's width; a minimum keeps the designer's 100 pixels.
+        txtSearch.TextBox.MinimumSize = New Size(100, 0)
+
         CustomFieldsCollection.Add(New String() {"52", "ITSCustomNumber"})
         CustomFieldsCollection.Add(New String() {"54", "TypeConfigNumber"})
         CustomFieldsCollection.Add(New String() {"57", "RequestNumber"})

@@ -9,6 +9,8 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the tool strip lays an empty text box out at its text's width; a minimum keeps the designer's 100 pixels.
+        Me.txtSearch.TextBox.MinimumSize = New Size(100, 0)
         Me.ASSETTableAdapter.FillFiltered(Me.CSupportDataSet.ASSET, "%" & Me.txtSearch.Text & "%")
     End Sub
 

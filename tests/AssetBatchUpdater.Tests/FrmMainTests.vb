@@ -73,6 +73,8 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub QuickSearchKeepsRowsWhereAnyColumnMatches()
+        ' Wide enough to type in, as the designer made it.
+        Assert.Equal(100, form.txtSearch.Width)
         form.txtSearch.Text = "finance"
         form.btnSearch.PerformClick()
         Assert.Equal({3}, ShownIDs())
@@ -97,6 +99,8 @@ Public Class FrmMainTests
 
         dialog = MyProject.Forms.frmAdvFilter
         dialog.Show()
+        ' The stored choice shows checked: row 2 is Manufacturer.
+        Assert.Equal(Of Object)(True, dialog.dgvAdvFilter.Rows(2).Cells("colUseFilter").Value)
         dialog.dgvAdvFilter.Rows(0).Cells("colUseFilter").Value = True
         dialog.btnCancel.PerformClick()
         Assert.False(form.FieldsCollection("Owner").UseAdvFilter)

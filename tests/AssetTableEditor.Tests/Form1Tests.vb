@@ -52,6 +52,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SearchRefillsWithMatchingNames()
+        ' Wide enough to type in, as the designer made it.
+        Assert.Equal(100, form.txtSearch.Width)
         form.txtSearch.Text = "PC"
         form.btnSearch.PerformClick()
         Assert.Equal({"PC-ALAN"}, Names(form.CSupportDataSet.ASSET))
