@@ -168,8 +168,9 @@ Public Class frmMain
 
     Private Sub DoSearch(ByVal SearchString As String)
 
-        ' Doubling single quotes keeps the text inside the filter's string literal.
-        SearchString = Replace(SearchString, "'", "''")
+        ' Doubling single quotes keeps the text inside the filter's string literal, and brackets
+        ' make LIKE take a wildcard or bracket in it as itself.
+        SearchString = System.Text.RegularExpressions.Regex.Replace(Replace(SearchString, "'", "''"), "[\[\]*%]", "[$0]")
 
         ASSETBindingSource.Filter = _
           "Owner LIKE '%" & SearchString & "%' OR " & _
@@ -226,7 +227,7 @@ Public Class frmMain
                         FilterString &= OperatorString & " " & mF.ColumnName & " IS " & InvertString & " NULL "
                     Else
                         If IsDate(mF.AdvFilterValue) Then
-                            FilterString &= OperatorString & " " & mF.ColumnName & " " & InvertString & " = #" & mF.AdvFilterValue & "# "
+                            FilterString &= OperatorString & InvertString & " (" & mF.ColumnName & " = #" & mF.AdvFilterValue & "#) "
                         Else
                             ' This field is left out of the filter, and the others still apply.
                             MsgBox("Cannot convert filter value (" & mF.AdvFilterValue & ") to date.")
@@ -305,6 +306,8 @@ Public Class frmMain
         For Each mRow As DataGridViewRow In ASSETDataGridView.Rows
             IDList &= mRow.Cells("AssetID").Value & ","
         Next
+        ' With no row shown there is nothing to update, and "ID IN ()" is no valid filter.
+        If IDList = "" Then Exit Sub
         DoFilterByIDList(IDList.Trim(","c))
 
         ' This suppresses the per-cell dirty count in CellValueChanged, and the count is taken

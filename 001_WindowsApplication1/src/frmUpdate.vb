@@ -12,11 +12,13 @@ Public Class frmUpdate
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
         If Not String.IsNullOrEmpty(cmbFields.Text) Then
 
-            ' Starts at No so a rejected date skips the update below.
+            ' Starts at No so a rejected date or field skips the update below.
             Dim result As MsgBoxResult = MsgBoxResult.No
             'Check for appropriate data entered
             If cmbFields.Text = "Purchase Date" And Not IsDate(txtNewValue.Text) Then
                 MsgBox("The value entered (" & txtNewValue.Text & ") is not a date.")
+            ElseIf Not cmbFields.Items.Contains(cmbFields.Text) Then
+                MsgBox("The field entered (" & cmbFields.Text & ") is not in the list.")
             Else
                 ' DefaultButton2 makes No the default, so pressing Enter doesn't confirm.
                 result = MsgBox("Update " & SelectedRecordsCount & " records?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
@@ -54,7 +56,8 @@ Public Class frmUpdate
 
 
     Private Sub FillAutoCompleteCustomSource()
-        ' The file must already exist; the relative path resolves against the current directory.
+        ' The relative path resolves against the current directory; until a value is saved there is no file.
+        If Not File.Exists(AUTOCOMPLETEPATH) Then Exit Sub
         Dim input As New StreamReader(AUTOCOMPLETEPATH)
 
         While Not input.EndOfStream
@@ -69,7 +72,7 @@ Public Class frmUpdate
         ' Only values not already in the suggestions are appended.
         If Not txtNewValue.AutoCompleteCustomSource.Contains(txtNewValue.Text) Then
             Dim output As New StreamWriter(AUTOCOMPLETEPATH, True)
-            output.WriteLine(vbNewLine & txtNewValue.Text)
+            output.WriteLine(txtNewValue.Text)
             output.Flush()
             output.Close()
             output = Nothing

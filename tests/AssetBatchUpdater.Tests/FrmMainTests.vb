@@ -84,6 +84,12 @@ Public Class FrmMainTests
         form.txtSearch.Text = "O'Brien"
         form.btnSearch.PerformClick()
         Assert.Empty(ShownIDs())
+
+        ' Wildcards and brackets in the text match themselves.
+        form.CSupportDataSet.ASSET.FindByID(2).COMMENTS = "50% off [sale]*"
+        form.txtSearch.Text = "50% off [sale]*"
+        form.btnSearch.PerformClick()
+        Assert.Equal({2}, ShownIDs())
     End Sub
 
     <Fact>
@@ -176,8 +182,12 @@ Public Class FrmMainTests
     Public Sub BatchUpdateSetsTheValueInEveryShownRow()
         Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(folder, "autocomplete.txt"), "Latitude" & vbNewLine)
         Environment.CurrentDirectory = folder
+        ' Before any value is saved there is no suggestions file, and the dialog still opens.
+        form.btnUpdate.PerformClick()
+        Assert.True(MyProject.Forms.frmUpdate.Visible)
+        MyProject.Forms.frmUpdate.Close()
+        File.WriteAllText(Path.Combine(folder, "autocomplete.txt"), "Latitude" & vbNewLine)
 
         GridRow(2).Cells("MODEL").Value = "Unsaved"
         Assert.Equal({"There are unsaved changes. You must save (or abandon) your changes before performing another update."}, Answer(Sub() form.btnUpdate.PerformClick(), DialogResult.OK))
@@ -196,6 +206,8 @@ Public Class FrmMainTests
         dialog.txtNewValue.Text = "soon"
         Assert.Equal({"The value entered (soon) is not a date."}, Answer(Sub() dialog.btnOk.PerformClick(), DialogResult.OK))
         Assert.Equal("Dirty: 0", form.lblEditedCount.Text)
+        dialog.cmbFields.Text = "Colour"
+        Assert.Equal({"The field entered (Colour) is not in the list."}, Answer(Sub() dialog.btnOk.PerformClick(), DialogResult.Yes))
 
         dialog.cmbFields.Text = "Model"
         dialog.txtNewValue.Text = "Precision"
@@ -207,6 +219,16 @@ Public Class FrmMainTests
         Answer(Sub() form.ASSETBindingNavigatorSaveItem.PerformClick(), DialogResult.Yes, DialogResult.OK)
         Assert.Equal("Precision", database.Execute("SELECT MODEL FROM dbo.ASSET WHERE ID = 1"))
         Assert.Equal("OptiPlex", database.Execute("SELECT MODEL FROM dbo.ASSET WHERE ID = 3"))
+
+        ' With no row shown a confirmed update changes nothing.
+        form.txtSearch.Text = "Lenovo"
+        form.btnSearch.PerformClick()
+        form.btnUpdate.PerformClick()
+        dialog = MyProject.Forms.frmUpdate
+        dialog.cmbFields.Text = "Model"
+        dialog.txtNewValue.Text = "Precision"
+        Assert.Equal({"Update 0 records?"}, Answer(Sub() dialog.btnOk.PerformClick(), DialogResult.Yes))
+        Assert.Equal("Dirty: 0", form.lblEditedCount.Text)
     End Sub
 
     <Fact>
