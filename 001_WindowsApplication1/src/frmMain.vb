@@ -81,9 +81,9 @@ Public Class frmMain
         If CSupportDataSet.HasChanges Then
 
             ' DefaultButton2 makes No the default, so pressing Enter does not save.
-            Dim MActionTable As MsgBoxResult = MsgBox("Are you sure you want to save changes?", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo)
+            Dim result As MsgBoxResult = MsgBox("Are you sure you want to save changes?", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo)
 
-            If MActionTable = MsgBoxResult.Yes Then
+            If result = MsgBoxResult.Yes Then
 
                 Dim AssetUpdateCount As Integer = 0
                 Dim CustomUpdateCount As Integer = 0
