@@ -292,7 +292,7 @@ Public Class frmMain
             frmUpdate.Show()
             ' SelectedRecordsCount is the number of rows currently shown, which are the rows
             ' BatchUpdate will change.
-            frmUpdate.SelectedRecordsCount = ASSETDataGridView.Rows.Count.ToString()
+            frmUpdate.SelectedRecordsCount = ASSETDataGridView.Rows.Count
         End If
 
     End Sub
