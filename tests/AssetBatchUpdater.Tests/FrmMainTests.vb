@@ -3,7 +3,7 @@ Imports WindowsApplication1.My
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Program 1's jobs through frmMain, its default instance and its adapter, against the stand-in.</summary>
+''' <summary>The Asset Batch Updater through frmMain, its default instance and its adapter, against the stand-in.</summary>
 Public Class FrmMainTests
     Implements IDisposable
 

@@ -4,7 +4,7 @@ Imports WindowsApplication1.cSupportDataSetTableAdapters
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Program 2's jobs through Form1 and its table adapters, against the stand-in.</summary>
+''' <summary>The asset table editor through Form1 and its table adapters, against the stand-in.</summary>
 Public Class Form1Tests
     Implements IDisposable
 
